@@ -124,7 +124,7 @@ Partial Class PDF
         '
         'Model1
         '
-        Me.Model1.AlignmentType = AlignmentType.Left
+        Me.Model1.AlignmentType = Syncfusion.Windows.Forms.Diagram.AlignmentType.Left
         Me.Model1.BackgroundStyle.PathBrushStyle = Syncfusion.Windows.Forms.Diagram.PathGradientBrushStyle.RectangleCenter
         Me.Model1.DocumentScale.DisplayName = "No Scale"
         Me.Model1.DocumentScale.Height = 1.0!

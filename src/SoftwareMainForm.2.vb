@@ -5,7 +5,7 @@ Partial Public Class SoftwareMainForm
 
     'New file
     Private Sub ShowNewForm(ByVal sender As Object, ByVal e As EventArgs) Handles NewToolStripMenuItem.Click, NewToolStripButton.Click
-        If MsgBox("Are you sure you want to start a new project?", Title:="New Project", Style:=MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+        If MsgBox("Are you sure you want to start a new project?", Title:="New Project", Buttons:=MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             PDF.Diagram1.Model.Clear()
             MyFilename = Nothing
             SavePrompt = True
@@ -87,7 +87,7 @@ Partial Public Class SoftwareMainForm
 
     'Exit application form
     Private Sub ExitToolsStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExitToolStripMenuItem.Click, ExitButton.Click
-        If MsgBox("Are you sure you want to exit?", Title:="Exit Application", Style:=MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+        If MsgBox("Are you sure you want to exit?", Title:="Exit Application", Buttons:=MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Application.Exit()
         End If
     End Sub
@@ -117,7 +117,7 @@ Partial Public Class SoftwareMainForm
 
 
     'Load the main form
-    Private Sub SoftwareMainForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SoftwareMainForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         On Error Resume Next
         'disable bottons if the diagram is not open
         If PDF.Diagram1 Is Nothing And PDF.Diagram1.Model IsNot Nothing Then
@@ -139,7 +139,7 @@ Partial Public Class SoftwareMainForm
         ToolStripStatusLabel4.Text = "Copyright © " & Today.Year & " by Syribex Brinerel MSc. BEng Chemical Engineering AMIChemE"
     End Sub
     'close the form
-    Private Sub SoftwareMainForm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub SoftwareMainForm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         On Error Resume Next
         Application.Exit()
     End Sub

@@ -288,7 +288,7 @@ Partial Public Class SoftwareMainForm
         Process.Start("http://www.vendor-three.example")
     End Sub
 
-    Private Sub VisitHeatexchangerssoftwarecomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisitHeatexchangerssoftwarecomToolStripMenuItem.Click
+    Private Sub VisitHeatexchangerssoftwarecomToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VisitWelrenorcomToolStripMenuItem.Click
         On Error Resume Next
         Process.Start("https://www.tools-portal.example")
     End Sub

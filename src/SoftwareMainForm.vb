@@ -78,4 +78,8 @@ Partial Public Class SoftwareMainForm
     ''' </summary>
     Private m_ChildFormNumber As Integer
 
+    'The open drawing's path, and whether it has changes to save
+    Private MyFilename As String
+    Private SavePrompt As Boolean
+
 End Class
