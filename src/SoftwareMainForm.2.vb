@@ -131,6 +131,9 @@ Partial Public Class SoftwareMainForm
             ZoomResetToolStripButton.Enabled = False
             PanToolStripButton.Enabled = False
         End If
+        ' The page is made a child before it is shown: under Mono, PDF_Load setting MdiParent on a
+        ' shown form raises Load a second time.
+        PDF.MdiParent = Me
         PDF.Show()
         Me.Text = "Quick Process & Instrumentation Diagram - DEMO VERSION - Version " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build & "." & My.Application.Info.Version.Revision
 
