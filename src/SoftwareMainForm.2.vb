@@ -144,6 +144,8 @@ Partial Public Class SoftwareMainForm
     'close the form
     Private Sub SoftwareMainForm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         On Error Resume Next
+        ' Under Mono, Application.Exit raises Closing on this form again: it is let run once.
+        RemoveHandler MyBase.Closing, AddressOf SoftwareMainForm_Closing
         Application.Exit()
     End Sub
 

@@ -149,7 +149,7 @@ Namespace Syncfusion.Windows.Forms.Diagram.Controls
             Return Model.Nodes.Cast(Of Node)().LastOrDefault(Function(n) n.EditStyle.AllowSelect AndAlso n.Contains(point))
         End Function
 
-        Friend Sub [Select](ByVal nodes As IEnumerable(Of Node))
+        Friend Sub SelectNodes(ByVal nodes As IEnumerable(Of Node))
             Dim chosen As Node() = nodes.ToArray()
             View.SelectionList.Clear()
             For Each node As Node In chosen
@@ -178,7 +178,7 @@ Namespace Syncfusion.Windows.Forms.Diagram.Controls
             Dim place As PointF = SnapPoint(View.ToPage(client))
             copy.Offset(place.X - copy.Bounds.X, place.Y - copy.Bounds.Y)
             Model.AppendChild(copy)
-            [Select](New Node() {copy})
+            SelectNodes(New Node() {copy})
         End Sub
 
         ''' <summary>Draws the page, its nodes and, on screen, the grid and the selection.</summary>

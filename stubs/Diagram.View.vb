@@ -212,7 +212,7 @@ Namespace Syncfusion.Windows.Forms.Diagram
                 If modifiers = Keys.None Then selection.Clear()
                 selection.Add(hit)
             End If
-            Diagram.Select(selection)
+            Diagram.SelectNodes(selection)
             moved = If(hit Is Nothing, Nothing, selection.ToArray())
             If moved IsNot Nothing Then startLocation = moved(0).Bounds.Location
             last = point
@@ -404,11 +404,11 @@ Namespace Syncfusion.Windows.Forms.Diagram
                 pasted.Add(copy)
             Next
             Diagram.Model.Add(pasted)
-            Diagram.Select(pasted)
+            Diagram.SelectNodes(pasted)
         End Sub
 
         Public Sub SelectAll()
-            Diagram.Select(Diagram.Model.Nodes.Cast(Of Node)().Where(Function(n) n.EditStyle.AllowSelect))
+            Diagram.SelectNodes(Diagram.Model.Nodes.Cast(Of Node)().Where(Function(n) n.EditStyle.AllowSelect))
         End Sub
     End Class
 

@@ -25,6 +25,7 @@ Friend Module TheProgram
                 uiThread = New Thread(AddressOf RunProgram) With {.IsBackground = True}
                 uiThread.SetApartmentState(ApartmentState.STA)
                 uiThread.Start()
+                AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf EndProgram
                 Assert.True(started.WaitOne(60000), "the program did not start")
             End If
         End SyncLock
@@ -37,6 +38,12 @@ Friend Module TheProgram
                             End Try
                         End Sub)
         If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+    End Sub
+
+    ''' <summary>Ends the program's message loop, so that the test domain can unload.</summary>
+    Private Sub EndProgram(ByVal sender As Object, ByVal e As EventArgs)
+        mainForm.BeginInvoke(New Action(AddressOf Application.ExitThread))
+        uiThread.Join(10000)
     End Sub
 
     Private Sub RunProgram()
