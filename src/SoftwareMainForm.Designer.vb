@@ -919,6 +919,7 @@ Partial Class SoftwareMainForm
         '
         'SnapToGridToolStripButton
         '
+        Me.SnapToGridToolStripButton.CheckOnClick = True
         Me.SnapToGridToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
         Me.SnapToGridToolStripButton.Image = My.Resources.Resources.snap_to_grid
         Me.SnapToGridToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta

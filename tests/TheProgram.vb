@@ -98,6 +98,13 @@ Friend Module TheProgram
         Drag(target, New Point(x, y), New Point(x, y))
     End Sub
 
+    ''' <summary>Clicks a tool strip's item with the mouse, as a user does.</summary>
+    Friend Sub ClickItem(ByVal item As ToolStripItem)
+        Dim center As New Point(item.Bounds.X + item.Bounds.Width \ 2, item.Bounds.Y + item.Bounds.Height \ 2)
+        Mouse(item.Owner, "Move", center.X, center.Y)
+        Click(item.Owner, center.X, center.Y)
+    End Sub
+
     ''' <summary>Starts a new page through File > New answered Yes, at 100 % with the select tool.</summary>
     Friend Sub NewPage()
         Answer(DialogResult.Yes)
