@@ -1001,6 +1001,7 @@ Partial Class SoftwareMainForm
         Me.FlowLayoutPanel2.Controls.Add(Me.UndoButton)
         Me.FlowLayoutPanel2.Controls.Add(Me.ExitButton)
         Me.FlowLayoutPanel2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.FlowLayoutPanel2.FlowDirection = System.Windows.Forms.FlowDirection.TopDown
         Me.FlowLayoutPanel2.Location = New System.Drawing.Point(733, 49)
         Me.FlowLayoutPanel2.Name = "FlowLayoutPanel2"
         Me.FlowLayoutPanel2.Size = New System.Drawing.Size(46, 496)
