@@ -47,19 +47,22 @@ Namespace Syncfusion.Windows.Forms.Diagram
 
         Friend Sub Draw(ByVal g As Graphics, ByVal page As SizeF)
             If Not Visible Then Return
+            If GridStyle = GridStyle.Point Then
+                For x As Single = 0 To page.Width Step Spacing
+                    For y As Single = 0 To page.Height Step Spacing
+                        g.FillRectangle(Brushes.Gray, x, y, 1, 1)
+                    Next
+                Next
+                Return
+            End If
             Using pen As New Pen(Color)
                 pen.DashStyle = DashStyle
                 For x As Single = 0 To page.Width Step Spacing
-                    For y As Single = 0 To page.Height Step Spacing
-                        If GridStyle = GridStyle.Point Then g.FillRectangle(Brushes.Gray, x, y, 1, 1)
-                    Next
-                    If GridStyle = GridStyle.Line Then g.DrawLine(pen, x, 0, x, page.Height)
+                    g.DrawLine(pen, x, 0, x, page.Height)
                 Next
-                If GridStyle = GridStyle.Line Then
-                    For y As Single = 0 To page.Height Step Spacing
-                        g.DrawLine(pen, 0, y, page.Width, y)
-                    Next
-                End If
+                For y As Single = 0 To page.Height Step Spacing
+                    g.DrawLine(pen, 0, y, page.Width, y)
+                Next
             End Using
         End Sub
     End Class

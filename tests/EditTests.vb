@@ -18,6 +18,13 @@ Public Class EditTests
         Return Program.Forms.PDF.Diagram1.View.SelectionList.Cast(Of Node)().ToList()
     End Function
 
+    Private Shared Sub AssertShowsNoDialog(ByVal button As Button)
+        Captions.Clear()
+        button.PerformClick()
+        Pump(300)
+        Assert.Empty(Captions)
+    End Sub
+
     ''' <summary>Presses a palette's first symbol and releases it over the diagram's client point.</summary>
     Private Shared Sub DragFromPalette(ByVal group As Control, ByVal target As Point)
         Dim diagram = Program.Forms.PDF.Diagram1
@@ -168,10 +175,7 @@ Public Class EditTests
         OnUi(Sub()
                  Dim diagram = Program.Forms.PDF.Diagram1
                  Dim shapes = PageWithTwoShapes()
-                 Captions.Clear()
-                 Program.Forms.SoftwareMainForm.LineStyleButton.PerformClick()
-                 Pump(300)
-                 Assert.Empty(Captions)
+                 AssertShowsNoDialog(Program.Forms.SoftwareMainForm.LineStyleButton)
 
                  Click(diagram, 320, 320)
                  Program.Forms.PDF.ColorDialog1.Color = Color.Red
@@ -187,10 +191,7 @@ Public Class EditTests
         OnUi(Sub()
                  Dim diagram = Program.Forms.PDF.Diagram1
                  Dim shapes = PageWithTwoShapes()
-                 Captions.Clear()
-                 Program.Forms.SoftwareMainForm.FillColorButton.PerformClick()
-                 Pump(300)
-                 Assert.Empty(Captions)
+                 AssertShowsNoDialog(Program.Forms.SoftwareMainForm.FillColorButton)
 
                  Dim pipe As New LineConnector(New PointF(100, 500), New PointF(200, 500))
                  diagram.Model.AppendChild(pipe)
