@@ -22,7 +22,7 @@ Public Class PDF
         SoftwareMainForm.CopyToolStripButton.Enabled = Diagram1.Controller.CanCopy
         SoftwareMainForm.PasteToolStripButton.Enabled = Diagram1.Controller.CanPaste
 
-        If Diagram1.View.SelectionList.Count > 0 Then
+        If Diagram1.View.SelectionList.Count > 1 Then
 
             SoftwareMainForm.SameWidthToolStripButton.Enabled = True
             SoftwareMainForm.SameHeightToolStripButton.Enabled = True

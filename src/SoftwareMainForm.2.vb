@@ -73,10 +73,10 @@ Partial Public Class SoftwareMainForm
             Dim FileInfo As New FileInfo(Filename)
             MyFilename = Filename
 
-            If FileInfo.Extension = ".pfd" Then
+            If FileInfo.Extension.ToLower() = ".pfd" Then
                 PDF.Diagram1.LoadBinary(Filename)
                 SavePrompt = False
-            ElseIf FileInfo.Extension = ".xml" Then
+            ElseIf FileInfo.Extension.ToLower() = ".xml" Then
                 PDF.Diagram1.LoadSoap(Filename)
                 SavePrompt = False
             End If
@@ -120,7 +120,7 @@ Partial Public Class SoftwareMainForm
     Private Sub SoftwareMainForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         On Error Resume Next
         'disable bottons if the diagram is not open
-        If PDF.Diagram1 Is Nothing And PDF.Diagram1.Model IsNot Nothing Then
+        If PDF.Diagram1 IsNot Nothing AndAlso PDF.Diagram1.Model IsNot Nothing Then
             ZoominToolStripButton.Enabled = True
             ZoomOutToolStripButton.Enabled = True
             ZoomResetToolStripButton.Enabled = True
@@ -369,6 +369,7 @@ Partial Public Class SoftwareMainForm
         If PDF.PrintDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             document.PrinterSettings = PDF.PrintDialog1.PrinterSettings
             document.Print()
+            If Err.Number <> 0 Then MsgBox("Can't print the diagram: " & Err.Description, MsgBoxStyle.Critical, "Error printing")
         End If
     End Sub
 
@@ -381,6 +382,7 @@ Partial Public Class SoftwareMainForm
         document.PrinterSettings.PrintRange = Printing.PrintRange.AllPages
         preview.Document = document
         preview.ShowDialog()
+        preview.Dispose()
 
 
     End Sub

@@ -98,6 +98,7 @@ Partial Public Class SoftwareMainForm
                 End If
                 PDF.Diagram1.EndUpdate()
             End If
+            fillstyledlg.Dispose()
         End If
     End Sub
 
