@@ -86,7 +86,7 @@ Partial Public Class SoftwareMainForm
 
 
     'Exit application form
-    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExitToolStripMenuItem.Click, ExitButton.Click
+    Private Sub ExitToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ExitToolStripMenuItem.Click, ExitButton.Click
         If MsgBox("Are you sure you want to exit?", Title:="Exit Application", Buttons:=MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             Application.Exit()
         End If
@@ -153,7 +153,7 @@ Partial Public Class SoftwareMainForm
         ZoomToolStrip.Visible = ZoomToolbarToolStripMenuItem.Checked
     End Sub
     'ZoomIn
-    Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ZoominToolStripButton.Click
+    Private Sub ZoominToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ZoominToolStripButton.Click
         On Error Resume Next
         PDF.Diagram1.View.ZoomIn()
     End Sub
@@ -274,7 +274,7 @@ Partial Public Class SoftwareMainForm
         PDF.Diagram1.Controller.ActivateTool("OrthogonalLinkTool")
     End Sub
     'Polyline
-    Private Sub PloyLineToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PloyLineToolStripButton.Click
+    Private Sub PolyLineToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PolyLineToolStripButton.Click
         On Error Resume Next
         PDF.Diagram1.Controller.ActivateTool("PolylineLinkTool")
     End Sub
@@ -326,7 +326,7 @@ Partial Public Class SoftwareMainForm
 
 
     'Deactivate
-    Private Sub ConnectionPortsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeactivateActiveToolButton.Click
+    Private Sub DeactivateActiveToolButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeactivateActiveToolButton.Click
         On Error Resume Next
         Dim tool As Tool = PDF.Diagram1.Controller.ActiveTool
         tool.Controller.DeactivateTool(tool)

@@ -90,7 +90,7 @@ Partial Class SoftwareMainForm
         Me.LineToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.DirectlineToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.OrthogonalLineToolStripButton = New System.Windows.Forms.ToolStripButton()
-        Me.PloyLineToolStripButton = New System.Windows.Forms.ToolStripButton()
+        Me.PolyLineToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.SplineCurveToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.BezierCurveToolStripButton = New System.Windows.Forms.ToolStripButton()
         Me.CommandsToolStrip = New System.Windows.Forms.ToolStrip()
@@ -744,7 +744,7 @@ Partial Class SoftwareMainForm
         '
         Me.ConnectorsToolStrip.Dock = System.Windows.Forms.DockStyle.None
         Me.ConnectorsToolStrip.ImageScalingSize = New System.Drawing.Size(32, 32)
-        Me.ConnectorsToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LineToolStripButton, Me.DirectlineToolStripButton, Me.OrthogonalLineToolStripButton, Me.PloyLineToolStripButton, Me.SplineCurveToolStripButton, Me.BezierCurveToolStripButton})
+        Me.ConnectorsToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LineToolStripButton, Me.DirectlineToolStripButton, Me.OrthogonalLineToolStripButton, Me.PolyLineToolStripButton, Me.SplineCurveToolStripButton, Me.BezierCurveToolStripButton})
         Me.ConnectorsToolStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.VerticalStackWithOverflow
         Me.ConnectorsToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.ConnectorsToolStrip.Name = "ConnectorsToolStrip"
@@ -779,14 +779,14 @@ Partial Class SoftwareMainForm
         Me.OrthogonalLineToolStripButton.Size = New System.Drawing.Size(35, 36)
         Me.OrthogonalLineToolStripButton.Text = "Orthogonal Line Link"
         '
-        'PloyLineToolStripButton
+        'PolyLineToolStripButton
         '
-        Me.PloyLineToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.PloyLineToolStripButton.Image = My.Resources.Resources.Ployline
-        Me.PloyLineToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.PloyLineToolStripButton.Name = "PloyLineToolStripButton"
-        Me.PloyLineToolStripButton.Size = New System.Drawing.Size(35, 36)
-        Me.PloyLineToolStripButton.Text = "Poly Line Link"
+        Me.PolyLineToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.PolyLineToolStripButton.Image = My.Resources.Resources.Polyline
+        Me.PolyLineToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.PolyLineToolStripButton.Name = "PolyLineToolStripButton"
+        Me.PolyLineToolStripButton.Size = New System.Drawing.Size(35, 36)
+        Me.PolyLineToolStripButton.Text = "Poly Line Link"
         '
         'SplineCurveToolStripButton
         '

@@ -8,7 +8,7 @@ Partial Class SoftwareMainForm
     Friend WithEvents LineToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents DirectlineToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents OrthogonalLineToolStripButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents PloyLineToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PolyLineToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents SplineCurveToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents BezierCurveToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents GridOptionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

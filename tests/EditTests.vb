@@ -62,7 +62,7 @@ Public Class EditTests
                  NewPage()
                  Dim tools As New Dictionary(Of ToolStripButton, Type) From {
                      {main.LineToolStripButton, GetType(LineConnector)}, {main.DirectlineToolStripButton, GetType(DirectedLineConnector)},
-                     {main.OrthogonalLineToolStripButton, GetType(OrthogonalConnector)}, {main.PloyLineToolStripButton, GetType(PolyLineConnector)},
+                     {main.OrthogonalLineToolStripButton, GetType(OrthogonalConnector)}, {main.PolyLineToolStripButton, GetType(PolyLineConnector)},
                      {main.SplineCurveToolStripButton, GetType(SplineConnector)}, {main.BezierCurveToolStripButton, GetType(BezierConnector)}}
                  For Each tool In tools
                      tool.Key.PerformClick()

@@ -100,9 +100,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property Ployline() As System.Drawing.Bitmap
+        Friend ReadOnly Property Polyline() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("Ployline"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("Polyline"), System.Drawing.Bitmap)
             End Get
         End Property
 
