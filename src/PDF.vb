@@ -46,38 +46,38 @@ Public Class PDF
         Me.WindowState = FormWindowState.Maximized
 
         ' The stamp sits at the page origin, 160 wide and 30 high.
-        Dim n1 As Syncfusion.Windows.Forms.Diagram.RoundRect
-        n1 = New Syncfusion.Windows.Forms.Diagram.RoundRect(0, 0, 160, 30)
+        Dim roundRect As Syncfusion.Windows.Forms.Diagram.RoundRect
+        roundRect = New Syncfusion.Windows.Forms.Diagram.RoundRect(0, 0, 160, 30)
 
-        Dim textLabel As New Syncfusion.Windows.Forms.Diagram.Label(n1, "Quick P&ID")
+        Dim textLabel As New Syncfusion.Windows.Forms.Diagram.Label(roundRect, "Quick P&ID")
         textLabel.Position = Position.Center
         textLabel.FontStyle.Bold = True
         textLabel.FontStyle.Family = "Corbel"
         textLabel.FontStyle.Size = 9
-        n1.Labels.Add(textLabel)
+        roundRect.Labels.Add(textLabel)
 
-        Dim DemoLabel As New Syncfusion.Windows.Forms.Diagram.Label(n1, "DEMO VERSION")
-        DemoLabel.Position = Position.LowerCenter
-        DemoLabel.OffsetX = 0
-        DemoLabel.OffsetY = 0.0
-        DemoLabel.FontStyle.Bold = True
-        DemoLabel.FontStyle.Italic = True
-        DemoLabel.FontStyle.Family = "Corbel"
-        DemoLabel.FontStyle.Size = 16
-        DemoLabel.Orientation = LabelOrientation.Horizontal
-        DemoLabel.HorizontalAlignment = StringAlignment.Center
-        DemoLabel.VerticalAlignment = StringAlignment.Far
-        n1.Labels.Add(DemoLabel)
+        Dim demoLabel As New Syncfusion.Windows.Forms.Diagram.Label(roundRect, "DEMO VERSION")
+        demoLabel.Position = Position.LowerCenter
+        demoLabel.OffsetX = 0
+        demoLabel.OffsetY = 0.0
+        demoLabel.FontStyle.Bold = True
+        demoLabel.FontStyle.Italic = True
+        demoLabel.FontStyle.Family = "Corbel"
+        demoLabel.FontStyle.Size = 16
+        demoLabel.Orientation = LabelOrientation.Horizontal
+        demoLabel.HorizontalAlignment = StringAlignment.Center
+        demoLabel.VerticalAlignment = StringAlignment.Far
+        roundRect.Labels.Add(demoLabel)
 
-        DemoLabel.ReadOnly = True
+        demoLabel.ReadOnly = True
         textLabel.ReadOnly = True
 
         ' Disable label drag
-        n1.AllowLabelDrag = False
+        roundRect.AllowLabelDrag = False
         ' Disable select option for node
-        n1.EditStyle.AllowSelect = False
+        roundRect.EditStyle.AllowSelect = False
         ' Add shape to page
-        Diagram1.Model.AppendChild(n1)
+        Diagram1.Model.AppendChild(roundRect)
 
         ' These ten are every palette group except Basic Shapes, Connection Lines, Flow Chart
         ' Shapes and Tables.
@@ -93,18 +93,18 @@ Public Class PDF
         CompressorsPaletteGroupView.EditMode = True
 
         ' Starts at y = 50, which leaves 20 units of space below the 30-high stamp.
-        Dim rect1 As New Syncfusion.Windows.Forms.Diagram.Rectangle(New RectangleF(10, 50, 200, 200))
+        Dim messageRectangle As New Syncfusion.Windows.Forms.Diagram.Rectangle(New RectangleF(10, 50, 200, 200))
 
-        Dim textLabel1 As New Syncfusion.Windows.Forms.Diagram.Label()
-        textLabel1.Constraints = LabelConstraints.Default Or LabelConstraints.Resize
+        Dim messageLabel As New Syncfusion.Windows.Forms.Diagram.Label()
+        messageLabel.Constraints = LabelConstraints.Default Or LabelConstraints.Resize
 
-        textLabel1.Text = "Demo version only allow access to" + Chr(13) + Chr(10) +
-            "Basic Shapes, Connection Lines, Flow Chart Shapes and Tables Symbols" + Chr(13) + Chr(10) +
+        messageLabel.Text = "Demo version only allow access to" + vbNewLine +
+            "Basic Shapes, Connection Lines, Flow Chart Shapes and Tables Symbols" + vbNewLine +
             "Other symbols are not available in this demo version"
-        textLabel1.FontStyle.Family = "Corbel"
-        textLabel1.FontStyle.Size = 12
-        rect1.Labels.Add(textLabel1)
-        Diagram1.Model.AppendChild(rect1)
+        messageLabel.FontStyle.Family = "Corbel"
+        messageLabel.FontStyle.Size = 12
+        messageRectangle.Labels.Add(messageLabel)
+        Diagram1.Model.AppendChild(messageRectangle)
 
     End Sub
 

@@ -20,19 +20,19 @@ Partial Public Class SoftwareMainForm
             textLabel.FontStyle.Family = "Corbel"
             textLabel.FontStyle.Size = 9
             roundRect.Labels.Add(textLabel)
-            Dim demoversiontext As Label = New Label(roundRect, "DEMO VERSION")
-            demoversiontext.Position = Syncfusion.Windows.Forms.Diagram.Position.BottomCenter
-            demoversiontext.OffsetX = CType(0, Single)
-            demoversiontext.OffsetY = CType(0, Single)
-            demoversiontext.FontStyle.Bold = True
-            demoversiontext.FontStyle.Italic = True
-            demoversiontext.FontStyle.Family = "Corbel"
-            demoversiontext.FontStyle.Size = 16
-            demoversiontext.Orientation = LabelOrientation.EightWay
-            demoversiontext.HorizontalAlignment = StringAlignment.Center
-            demoversiontext.VerticalAlignment = StringAlignment.Far
-            roundRect.Labels.Add(demoversiontext)
-            demoversiontext.ReadOnly = True
+            Dim demoLabel As Label = New Label(roundRect, "DEMO VERSION")
+            demoLabel.Position = Syncfusion.Windows.Forms.Diagram.Position.BottomCenter
+            demoLabel.OffsetX = 0
+            demoLabel.OffsetY = 0
+            demoLabel.FontStyle.Bold = True
+            demoLabel.FontStyle.Italic = True
+            demoLabel.FontStyle.Family = "Corbel"
+            demoLabel.FontStyle.Size = 16
+            demoLabel.Orientation = LabelOrientation.EightWay
+            demoLabel.HorizontalAlignment = StringAlignment.Center
+            demoLabel.VerticalAlignment = StringAlignment.Far
+            roundRect.Labels.Add(demoLabel)
+            demoLabel.ReadOnly = True
             textLabel.ReadOnly = True
             roundRect.AllowLabelDrag = False
             roundRect.EditStyle.AllowSelect = False
@@ -49,14 +49,14 @@ Partial Public Class SoftwareMainForm
             PDF.DriversPaletteGroupView.EditMode = True
             PDF.CompressorsPaletteGroupView.EditMode = True
 
-            Dim fancyRectangle As Rectangle = New Rectangle(New Drawing.RectangleF(10, 50, 200, 200))
-            Dim fancyLabel As New Label
-            fancyLabel.Constraints = LabelConstraints.PointToPoint
-            fancyLabel.Text = "Demo version only allow access to" & vbNewLine & "Basic Shapes, Connection Lines, Flow Chart Shapes and Tables Symbols" & vbNewLine & "Other symbols are not available in this demo version"
-            fancyLabel.FontStyle.Family = "Corbel"
-            fancyLabel.FontStyle.Size = 12
-            fancyRectangle.Labels.Add(fancyLabel)
-            PDF.Diagram1.Model.AppendChild(fancyRectangle)
+            Dim messageRectangle As Rectangle = New Rectangle(New Drawing.RectangleF(10, 50, 200, 200))
+            Dim messageLabel As New Label
+            messageLabel.Constraints = LabelConstraints.PointToPoint
+            messageLabel.Text = "Demo version only allow access to" & vbNewLine & "Basic Shapes, Connection Lines, Flow Chart Shapes and Tables Symbols" & vbNewLine & "Other symbols are not available in this demo version"
+            messageLabel.FontStyle.Family = "Corbel"
+            messageLabel.FontStyle.Size = 12
+            messageRectangle.Labels.Add(messageLabel)
+            PDF.Diagram1.Model.AppendChild(messageRectangle)
         End If
     End Sub
 
@@ -64,11 +64,9 @@ Partial Public Class SoftwareMainForm
     'Open file
     Private Sub OpenFile(ByVal sender As Object, ByVal e As EventArgs) Handles OpenToolStripMenuItem.Click, OpenToolStripButton.Click
         Dim OpenDrawing As New OpenFileDialog
-        Dim Dlg As DialogResult
         OpenDrawing.Filter = "PFD file(*.pfd)|*.pfd|XML file(*.xml)|*.xml"
-        Dlg = OpenDrawing.ShowDialog(Me)
 
-        If Dlg = DialogResult.OK Then
+        If OpenDrawing.ShowDialog(Me) = DialogResult.OK Then
             Dim Filename As String = OpenDrawing.FileName
             Dim FileInfo As New FileInfo(Filename)
             MyFilename = Filename
@@ -182,7 +180,7 @@ Partial Public Class SoftwareMainForm
         If PDF.Diagram1.View.Grid.Visible = False Then
             PDF.Diagram1.View.Grid.Visible = True
         End If
-        PDF.Diagram1.View.Grid.GridStyle = 1
+        PDF.Diagram1.View.Grid.GridStyle = GridStyle.Line
     End Sub
     'Dot style
     Private Sub DotToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DotToolStripButton.Click
@@ -190,7 +188,7 @@ Partial Public Class SoftwareMainForm
         If PDF.Diagram1.View.Grid.Visible = False Then
             PDF.Diagram1.View.Grid.Visible = True
         End If
-        PDF.Diagram1.View.Grid.GridStyle = 0
+        PDF.Diagram1.View.Grid.GridStyle = GridStyle.Point
     End Sub
     'View RulerToolStrip
     Private Sub RulerToolStripButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RulerToolStripButton.Click
