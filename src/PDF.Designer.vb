@@ -50,7 +50,7 @@ Partial Class PDF
         Me.DriversGroupBarItem = New Syncfusion.Windows.Forms.Tools.GroupBarItem()
         Me.DryersGroupBarItem = New Syncfusion.Windows.Forms.Tools.GroupBarItem()
         Me.FiltersGroupBarItem = New Syncfusion.Windows.Forms.Tools.GroupBarItem()
-        Me.FlowChartShpesGroupBarItem = New Syncfusion.Windows.Forms.Tools.GroupBarItem()
+        Me.FlowChartShapesGroupBarItem = New Syncfusion.Windows.Forms.Tools.GroupBarItem()
         Me.HeatExchangersGroupBarItem = New Syncfusion.Windows.Forms.Tools.GroupBarItem()
         Me.MixersGroupBarItem = New Syncfusion.Windows.Forms.Tools.GroupBarItem()
         Me.PumpsGroupBarItem = New Syncfusion.Windows.Forms.Tools.GroupBarItem()
@@ -201,7 +201,7 @@ Partial Class PDF
         Me.PaletteGroupBar1.GridOfficeScrollBars = Syncfusion.Windows.Forms.OfficeScrollBars.Office2007
         Me.PaletteGroupBar1.GroupBarDropDownToolTip = Nothing
         Me.PaletteGroupBar1.GroupBarItemHeight = 30
-        Me.PaletteGroupBar1.GroupBarItems.AddRange(New Syncfusion.Windows.Forms.Tools.GroupBarItem() {Me.BasicShapesGroupBarItem, Me.ConnectionLinesGroupBarItem, Me.CompressorsGroupBarItem, Me.DriversGroupBarItem, Me.DryersGroupBarItem, Me.FiltersGroupBarItem, Me.FlowChartShpesGroupBarItem, Me.HeatExchangersGroupBarItem, Me.MixersGroupBarItem, Me.PumpsGroupBarItem, Me.SymbolsInstrumentsGroupBarItem, Me.TablesGroupBarItem, Me.ValvesGroupBarItem, Me.VesselsTanksGroupBarItem})
+        Me.PaletteGroupBar1.GroupBarItems.AddRange(New Syncfusion.Windows.Forms.Tools.GroupBarItem() {Me.BasicShapesGroupBarItem, Me.ConnectionLinesGroupBarItem, Me.CompressorsGroupBarItem, Me.DriversGroupBarItem, Me.DryersGroupBarItem, Me.FiltersGroupBarItem, Me.FlowChartShapesGroupBarItem, Me.HeatExchangersGroupBarItem, Me.MixersGroupBarItem, Me.PumpsGroupBarItem, Me.SymbolsInstrumentsGroupBarItem, Me.TablesGroupBarItem, Me.ValvesGroupBarItem, Me.VesselsTanksGroupBarItem})
         Me.PaletteGroupBar1.IndexOnVisibleItems = True
         Me.PaletteGroupBar1.Location = New System.Drawing.Point(0, 0)
         Me.PaletteGroupBar1.MinimizeButtonToolTip = Nothing
@@ -572,11 +572,11 @@ Partial Class PDF
         Me.FiltersGroupBarItem.Client = Me.FiltersPaletteGroupView
         Me.FiltersGroupBarItem.Text = "Filters"
         '
-        'FlowChartShpesGroupBarItem
+        'FlowChartShapesGroupBarItem
         '
-        Me.FlowChartShpesGroupBarItem.BackColor = System.Drawing.Color.Gold
-        Me.FlowChartShpesGroupBarItem.Client = Me.FlowChartShapesPaletteGroupView
-        Me.FlowChartShpesGroupBarItem.Text = "Flow Chart Shapes"
+        Me.FlowChartShapesGroupBarItem.BackColor = System.Drawing.Color.Gold
+        Me.FlowChartShapesGroupBarItem.Client = Me.FlowChartShapesPaletteGroupView
+        Me.FlowChartShapesGroupBarItem.Text = "Flow Chart Shapes"
         '
         'HeatExchangersGroupBarItem
         '
@@ -719,7 +719,7 @@ Partial Class PDF
     Friend WithEvents OverviewControl1 As Syncfusion.Windows.Forms.Diagram.Controls.OverviewControl
     Friend WithEvents Diagram1 As Syncfusion.Windows.Forms.Diagram.Controls.Diagram
     Friend WithEvents Model1 As Syncfusion.Windows.Forms.Diagram.Model
-    Friend WithEvents FlowChartShpesGroupBarItem As Syncfusion.Windows.Forms.Tools.GroupBarItem
+    Friend WithEvents FlowChartShapesGroupBarItem As Syncfusion.Windows.Forms.Tools.GroupBarItem
     Friend WithEvents FlowChartShapesPaletteGroupView As Syncfusion.Windows.Forms.Diagram.Controls.PaletteGroupView
     Friend WithEvents BasicShapesPaletteGroupView As Syncfusion.Windows.Forms.Diagram.Controls.PaletteGroupView
     Friend WithEvents ConnectionLinesPaletteGroupView As Syncfusion.Windows.Forms.Diagram.Controls.PaletteGroupView
